@@ -1,0 +1,17 @@
+Public Class dlgPass
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub dlgPass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The default instance keeps its text between uses, so the last password is cleared.
+        txtPass.Text = ""
+    End Sub
+End Class

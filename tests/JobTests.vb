@@ -6,9 +6,11 @@ Public Class StartTests
         comm.db.Close()
         Assert.True(comm.db.Connect())
         Sql("delete from settings where settingname='delay'")
+        comm.db.updatesetting("SafeCode", " 4321 ")
+        comm.db.updatesetting("picshowtype", "2")
         Assert.True(MyProject.Forms.frmMain.loadsettings())
-        Assert.Equal("123456", comm.vars.safecode)
-        Assert.Equal(PictureBoxSizeMode.StretchImage, MyProject.Forms.frmMain.picFace1.SizeMode)
+        Assert.Equal("4321", comm.vars.safecode)
+        Assert.Equal(PictureBoxSizeMode.AutoSize, MyProject.Forms.frmMain.picface18.SizeMode)
         Assert.Equal(7, comm.vars.delay)
         Assert.Equal("7", Sql("select settingvalue from settings where settingname='delay'"))
     End Sub

@@ -413,9 +413,9 @@ Public Class DataClass
     ''' Integer default, 0.
     ''' </summary>
     Public Function getpjnum(ByVal name As String, ByVal pjtype As String, ByVal starttime As Date, ByVal stoptime As Date) As Integer
+        Dim sqlconnection As New SqlConnection
         Try
             Dim strsql As String
-            Dim sqlconnection As New SqlConnection
             sqlconnection.ConnectionString = connectstring
             sqlconnection.Open()
             Dim sqlcommand As New SqlCommand("", sqlconnection)
@@ -434,6 +434,7 @@ Public Class DataClass
             sqlconnection.Dispose()
             Return strsql
         Catch ex As Exception
+            sqlconnection.Close()
             MsgBox(Err.Description)
         End Try
     End Function
@@ -683,12 +684,12 @@ Public Class DataClass
     ''' connection, because this session may not be using the database that is being restored.
     ''' </summary>
     Public Sub restoredata(ByVal path As String)
+        Dim sqlconnect As New SqlConnection
         Try
             If sqlCon.State = ConnectionState.Open Then
                 sqlCon.Close()
             End If
             Dim mycom As SqlCommand
-            Dim sqlconnect As New SqlConnection
             sqlconnect.ConnectionString = connectstring
             sqlconnect.Open()
             mycom = New SqlCommand("", sqlconnect)
@@ -702,6 +703,8 @@ Public Class DataClass
             mycom.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
+        Finally
+            sqlconnect.Close()
         End Try
     End Sub
     ''' <summary>

@@ -154,11 +154,11 @@ Public Class dlgSetting
     End Sub
 
     ''' <summary>
-    ''' IsNumeric is False for an empty string, so deleting all the text lands here too, and so does
-    ''' this handler's own reset to "", which raises TextChanged again.
+    ''' An empty box is let through, so the user can clear it and this handler's own reset to ""
+    ''' does not warn a second time.
     ''' </summary>
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        If Not IsNumeric(TextBox1.Text) Then
+        If TextBox1.Text <> "" AndAlso Not IsNumeric(TextBox1.Text) Then
             TextBox1.Text = ""
             MsgBox("请输入数字")
         End If

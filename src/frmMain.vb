@@ -29,7 +29,7 @@ Partial Public Class frmMain
         vars.computerid = getcomputerid()
         vars.dayuse = db.GetSettingValue("dayuse")
         vars.myregcode = db.GetSettingValue("regcode")
-        vars.delay = db.GetSettingValue("delay")
+        vars.delay = Val(db.GetSettingValue("delay"))
 
         ' All eighteen photo boxes share one display mode; no box has its own setting.
         picFace1.SizeMode = vars.picshowtype
@@ -77,7 +77,7 @@ Partial Public Class frmMain
                 delay(t) = 0
             Next
         Catch ex As Exception
-
+            MsgBox(Err.Description)
         End Try
 
 

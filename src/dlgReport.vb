@@ -20,13 +20,10 @@ Public Class dlgReport
     End Sub
 
     Private Sub dlgReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim t1, t2 As String
         Dim dtStart, dtStop As DateTime
-        t1 = Now.Year
-        t2 = "-"
         ' Start is midnight on the 1st of the current month and the stop is 23:59:59 on its last
         ' day, e.g. 1 to 30 for a 30-day month.
-        dtStart = DateTime.Parse(t1 & t2 & Now.Month & "-1 0:0:0")
+        dtStart = DateTime.Parse(Now.Year & "-" & Now.Month & "-1 0:0:0")
 
         dtStop = DateTime.Parse(Now.Year & "-" & Now.Month & "-" & DateTime.DaysInMonth(Now.Year, Now.Month) & " 23:59:59")
         starttime.Value = dtStart
@@ -123,7 +120,7 @@ Public Class dlgReport
         intLV = 0
 
         sngIncrement = 15
-        sngX = 10
+        sngY = 10
         ' Amount to offset text by.
         sngYAmount = 0
 
@@ -136,7 +133,7 @@ Public Class dlgReport
         intRows = rcMargin.Height / printFont.GetHeight(e.Graphics)
 
         ' The title is drawn at x 15, y 10. Rows start 30 below that.
-        e.Graphics.DrawString("评价系统报表：" & starttime.Value.ToString & " - " & stoptime.Value.ToString & "  打印时间:" & Now.ToString, printFont, Brushes.Black, sngIncrement, sngX, New StringFormat())
+        e.Graphics.DrawString("评价系统报表：" & starttime.Value.ToString & " - " & stoptime.Value.ToString & "  打印时间:" & Now.ToString, printFont, Brushes.Black, sngIncrement, sngY, New StringFormat())
 
         '  Print from where left off. This
         '  variable is only set when there
@@ -162,7 +159,7 @@ Public Class dlgReport
 
 
             '  Sets the X dimension of the text.
-            sngY = sngIncrement
+            sngX = sngIncrement
 
             ' Draw the column headings
             If lstMX.Visible = True Then
@@ -170,10 +167,10 @@ Public Class dlgReport
             Else
                 strText = "职员                   好评                中评               差评              好评率"
             End If
-            e.Graphics.DrawString(strText, printFont, Brushes.Black, sngY, 15 + sngX, New StringFormat)
+            e.Graphics.DrawString(strText, printFont, Brushes.Black, sngX, 15 + sngY, New StringFormat)
             '  Sets the Y dimension of the text. Total
             '  amount of spaces plus the height of the font.
-            sngYAmount = sngX + 30 + (intLV * printFont.GetHeight(e.Graphics))
+            sngYAmount = sngY + 30 + (intLV * printFont.GetHeight(e.Graphics))
 
             '  Loop through numbers of subitems.
             For intCounter As Integer = 0 To (printObject.SubItems.Count - 1)
@@ -181,10 +178,10 @@ Public Class dlgReport
                 '  Assign value of ListView subitem to string for print.
                 strText = printObject.SubItems(intCounter).Text
 
-                e.Graphics.DrawString(strText, printFont, Brushes.Black, sngY, sngYAmount, New StringFormat)
+                e.Graphics.DrawString(strText, printFont, Brushes.Black, sngX, sngYAmount, New StringFormat)
                 ' Moves right by the on-screen column width, so the printout keeps the list's
                 ' column layout. This needs a column for every subitem.
-                sngY += lv.Columns.Item(intCounter).Width
+                sngX += lv.Columns.Item(intCounter).Width
             Next
             intLV += 1
         Next

@@ -338,7 +338,7 @@ Public Class DataClass
     ''' the value "7", and "7" is returned. If several rows share the name, the last one read wins.
     ''' On failure it returns the string form of False.
     ''' </summary>
-    Public Function GetSettingValue(ByVal val As String) As String
+    Public Function GetSettingValue(ByVal settingname As String) As String
         Dim returnval As String = ""
         If sqlCon.State = ConnectionState.Closed Then
             sqlCon.Open()
@@ -346,13 +346,13 @@ Public Class DataClass
         Try
             Dim mycom As New SqlCommand("", sqlCon)
             mycom.CommandText = "select * from settings where settingname=@settingname"
-            mycom.Parameters.AddWithValue("@settingname", val)
+            mycom.Parameters.AddWithValue("@settingname", settingname)
             Dim myread As SqlDataReader = mycom.ExecuteReader
             If myread.HasRows = False Then
                 ' The reader on sqlCon is still open at this point, so initsetting opens its own
                 ' connection; without Multiple Active Result Sets in the connection string, sqlCon
                 ' cannot run a second command until the reader closes.
-                initsetting(val, "7")
+                initsetting(settingname, "7")
                 myread.Close()
                 mycom.Dispose()
                 Return "7"
@@ -415,7 +415,7 @@ Public Class DataClass
     Public Function getpjnum(ByVal name As String, ByVal pjtype As String, ByVal starttime As Date, ByVal stoptime As Date) As Integer
         Dim sqlconnection As New SqlConnection
         Try
-            Dim strsql As String
+            Dim strcount As String
             sqlconnection.ConnectionString = connectstring
             sqlconnection.Open()
             Dim sqlcommand As New SqlCommand("", sqlconnection)
@@ -427,12 +427,12 @@ Public Class DataClass
             sqlcommand.Parameters.AddWithValue("@stoptime", stoptime)
             Dim sqlreader As SqlDataReader = sqlcommand.ExecuteReader()
             sqlreader.Read()
-            strsql = sqlreader.GetValue(0)
+            strcount = sqlreader.GetValue(0)
             sqlreader.Close()
             sqlcommand.Dispose()
             sqlconnection.Close()
             sqlconnection.Dispose()
-            Return strsql
+            Return strcount
         Catch ex As Exception
             sqlconnection.Close()
             MsgBox(Err.Description)
@@ -447,8 +447,8 @@ Public Class DataClass
         Try
             Dim lvi As ListViewItem
             Dim hping As Double
+            Dim zping As Double
             Dim cping As Double
-            Dim pping As Double
             If sqlCon.State = ConnectionState.Closed Then
                 sqlCon.Open()
             End If
@@ -460,11 +460,11 @@ Public Class DataClass
                 ' Column 1 of employee is the name, and ratings are counted against that text.
                 lvi.Text = myread.GetValue(1)
                 hping = getpjnum(lvi.Text, "好评", starttime, stoptime)
-                cping = getpjnum(lvi.Text, "中评", starttime, stoptime)
-                pping = getpjnum(lvi.Text, "差评", starttime, stoptime)
+                zping = getpjnum(lvi.Text, "中评", starttime, stoptime)
+                cping = getpjnum(lvi.Text, "差评", starttime, stoptime)
                 lvi.SubItems.Add(hping.ToString)
+                lvi.SubItems.Add(zping.ToString)
                 lvi.SubItems.Add(cping.ToString)
-                lvi.SubItems.Add(pping.ToString)
                 ' A zero good count is handled separately. With no ratings at all, the division
                 ' would be 0/0, and "#.##" renders 0 as an empty string, so "0%" is written
                 ' directly.
@@ -474,7 +474,7 @@ Public Class DataClass
                     ' Share of good ratings among all three types, to at most two decimals. For
                     ' example, 2 good, 1 neutral and 0 bad gives 66.67%; 4 good and nothing else
                     ' gives "100%".
-                    lvi.SubItems.Add((hping / (cping + pping + hping) * 100).ToString("#.##") & "%")
+                    lvi.SubItems.Add((hping / (zping + cping + hping) * 100).ToString("#.##") & "%")
                 End If
                 lst.Items.Add(lvi)
             End While
